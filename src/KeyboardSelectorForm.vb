@@ -45,8 +45,8 @@ Public Class KeyboardSelectorForm
 
         pMargins.cxLeftWidth = 10
         ' Margins that together exceed the window stretch the glass over the whole client area.
-        ' The width plus 100 stays larger than the 914 the toggle button can set, so the widened
-        ' form is still covered.
+        ' The width plus 100 stays larger than the widest the toggle button can set (the width the
+        ' form opens with), so the widened form is still covered.
         pMargins.cxRightWidth = Me.Width + 100
         pMargins.cyTopHeight = 10
         ' Uses the full height for the same reason. The glass then reaches the bottom edge
@@ -488,14 +488,17 @@ Public Class KeyboardSelectorForm
         ' The button text is the only state. Any text other than ">>" counts as expanded, so the
         ' designer's initial "<<" collapses the form on the first click.
         If KeyboardSelectorButton65.Text = ">>" Then
-            ' Width is the outer window width, while button positions are client coordinates. At
-            ' 914 the column starting at x 853 with width 54 (ending at 907) is visible.
-            Me.Width = 914
+            ' Width is the outer window width, while button positions are client coordinates, so
+            ' the frame (Width less ClientSize.Width, 6 at design scale) is added. The column
+            ' starting at x 853 with width 54 (ending at 907) is visible, with the one pixel the
+            ' design leaves after it: 914 at design scale, scaled alike with the form.
+            Me.Width = Me.Width - Me.ClientSize.Width + KeyboardSelectorButton68.Right + 1
             KeyboardSelectorButton65.Text = "<<"
         Else
-            ' At 837 the column at x 853 falls outside the window. The toggle button itself, at x
-            ' 794 with width 37, ends at 831 and stays visible.
-            Me.Width = 837
+            ' The client area ends where the toggle button ends (x 794 with width 37, so 831 at
+            ' design scale), so the column at x 853 falls outside the window and the button stays
+            ' visible: 837 at design scale.
+            Me.Width = Me.Width - Me.ClientSize.Width + KeyboardSelectorButton65.Right
             KeyboardSelectorButton65.Text = ">>"
         End If
 
