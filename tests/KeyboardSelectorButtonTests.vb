@@ -31,7 +31,7 @@ Public Class KeyboardSelectorButtonTests
     Public Sub SecondTextAndImageChangeWhatTheKeyDraws()
         Using form As New KeyboardSelectorForm
             form.Show()
-            Dim key As KeyboardSelectorButton = DirectCast(form.Controls("KeyboardSelectorButton3"), KeyboardSelectorButton)
+            Dim key As KeyboardSelectorButton = KeyboardSelectorFormTests.Key(form, 3)
             Dim withSecondText As Bitmap = Draw(key)
             key.SecondText = Nothing
             Dim legendOnly As Bitmap = Draw(key)

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class KeyboardSelectorFormTests
 
-    Private Shared Function Key(ByVal form As KeyboardSelectorForm, ByVal number As Integer) As KeyboardSelectorButton
+    Friend Shared Function Key(ByVal form As KeyboardSelectorForm, ByVal number As Integer) As KeyboardSelectorButton
         Return DirectCast(form.Controls("KeyboardSelectorButton" & number), KeyboardSelectorButton)
     End Function
 
