@@ -440,10 +440,9 @@ Public Class KeyboardSelectorForm
     End Sub
 
     Private Sub KeyboardSelectorButton58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyboardSelectorButton58.Click
-        ' Strg stores the modifier flag Keys.Control, not the key code Keys.ControlKey that the
-        ' Alt Gr button stores. Code comparing the result must expect whichever value the button
-        ' actually returns.
-        selectedKey = Keys.Control
+        ' Strg stores the key code Keys.ControlKey, as the Alt Gr button does, not the modifier
+        ' flag Keys.Control, which no pressed key code matches.
+        selectedKey = Keys.ControlKey
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -474,7 +473,7 @@ Public Class KeyboardSelectorForm
     End Sub
 
     Private Sub KeyboardSelectorButton62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyboardSelectorButton62.Click
-        selectedKey = Keys.Print
+        selectedKey = Keys.PrintScreen
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -19,7 +19,8 @@ Public Class KeyboardSelectorFormTests
     <Theory>
     <InlineData(41, Keys.A)>
     <InlineData(32, Keys.Oemtilde)>
-    <InlineData(58, Keys.Control)>
+    <InlineData(58, Keys.ControlKey)>
+    <InlineData(62, Keys.PrintScreen)>
     Public Sub PickingAKeyReturnsItAndClosesTheDialog(ByVal number As Integer, ByVal expected As Keys)
         Using form As New KeyboardSelectorForm
             AddHandler form.Shown, Sub() Key(form, number).PerformClick()
