@@ -53,12 +53,9 @@ Public Class KeyboardSelectorForm
         ' regardless of the top margin.
         pMargins.cyBottomHeight = Me.Height
 
-        Dim hwnd As IntPtr
-        hwnd = Me.Handle
-
-        ' The result is ignored on purpose of this code path. A failure only costs the glass
-        ' effect, and the keys still work on the black background.
-        Dim result As Integer = DwmExtendFrameIntoClientArea(hwnd, pMargins)
+        ' The result is ignored on purpose. A failure only costs the glass effect, and the keys
+        ' still work on the black background.
+        DwmExtendFrameIntoClientArea(Me.Handle, pMargins)
 
         ' Shifted characters of a German layout, drawn as a second label. The designer leaves
         ' every SecondText as Nothing, so these lines are the only place they are set.
