@@ -484,17 +484,16 @@ Public Class KeyboardSelectorForm
         ' The button text is the only state. Any text other than ">>" counts as expanded, so the
         ' designer's initial "<<" collapses the form on the first click.
         If KeyboardSelectorButton65.Text = ">>" Then
-            ' Width is the outer window width, while button positions are client coordinates, so
-            ' the frame (Width less ClientSize.Width, 6 at design scale) is added. The column
+            ' Button positions are client coordinates, so the client width is set. The column
             ' starting at x 853 with width 54 (ending at 907) is visible, with the one pixel the
-            ' design leaves after it: 914 at design scale, scaled alike with the form.
-            Me.Width = Me.Width - Me.ClientSize.Width + KeyboardSelectorButton68.Right + 1
+            ' design leaves after it: 908 at design scale, scaled alike with the form.
+            Me.ClientSize = New Size(KeyboardSelectorButton68.Right + 1, Me.ClientSize.Height)
             KeyboardSelectorButton65.Text = "<<"
         Else
             ' The client area ends where the toggle button ends (x 794 with width 37, so 831 at
             ' design scale), so the column at x 853 falls outside the window and the button stays
-            ' visible: 837 at design scale.
-            Me.Width = Me.Width - Me.ClientSize.Width + KeyboardSelectorButton65.Right
+            ' visible.
+            Me.ClientSize = New Size(KeyboardSelectorButton65.Right, Me.ClientSize.Height)
             KeyboardSelectorButton65.Text = ">>"
         End If
 
